@@ -230,13 +230,17 @@ Partial Public Class B9273DAC
 
 #Region "Methods"
 
+        Public Sub New(ByVal value As Object)
+            Me.acn = value
+        End Sub
+
         ''' <summary>
         ''' Shallow clone: each field of the boxed value is copied into a fresh instance, so the
         ''' copy does not share the box. Referenced objects are still shared. A null value stays
         ''' null.
         ''' </summary>
         Public Overrides Function __n5261a2c397b15bb835f43880() As B9273DAC.o
-            Dim copy As Object = Nothing
+            Dim copy As ValueType = Nothing
             If Me.acn IsNot Nothing Then
                 Dim valueType As Type = Me.acn.GetType()
                 Dim fields As FieldInfo() = valueType.GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
@@ -266,6 +270,65 @@ Partial Public Class B9273DAC
 #Region "Fields"
 
         Private acn As Object
+
+#End Region
+
+    End Class
+
+    Private MustInherit Class gf
+
+#Region "Methods"
+
+        Public MustOverride Sub __n675d52d9ab1247bcad98daa5(ByVal value As Integer)
+
+        Public MustOverride Function __ne028b04065d3807c7a36f59b() As Integer
+
+#End Region
+
+    End Class
+
+    ''' <summary>
+    ''' One exception block: the range it covers and its entries.
+    ''' </summary>
+    Private NotInheritable Class A6AB3C30
+
+#Region "Methods"
+
+        Public Sub New(ByVal rangeStart As Integer, ByVal rangeEnd As Integer)
+            Me.rangeStart = rangeStart
+            Me.rangeEnd = rangeEnd
+        End Sub
+
+        Public Function po() As Integer
+            Return Me.rangeStart
+        End Function
+
+        Public Function pp() As Integer
+            Return Me.rangeEnd
+        End Function
+
+        ''' <summary>
+        ''' Orders by start, then the longer range first, so of the blocks that share a start the
+        ''' innermost comes last and is popped first.
+        ''' </summary>
+        Public Function ED0614B9(ByVal other As B9273DAC.A6AB3C30) As Integer
+            If Me.rangeStart <> other.rangeStart Then
+                Return Me.rangeStart.CompareTo(other.rangeStart)
+            End If
+            Return other.rangeEnd.CompareTo(Me.rangeEnd)
+        End Function
+
+        Public Sub pn(ByVal kind As Byte, ByVal firstValue As Integer, ByVal secondValue As Integer)
+            Me.entries.Add(Tuple.Create(kind, firstValue, secondValue))
+        End Sub
+
+#End Region
+
+#Region "Fields"
+
+        Private rangeStart As Integer
+        Private rangeEnd As Integer
+        Private entries As New List(Of Tuple(Of Byte, Integer, Integer))
 
 #End Region
 
@@ -349,8 +412,8 @@ Partial Public Class B9273DAC
 
 #Region "Fields"
 
-        Private activeIndices As Stack(Of Integer)
-        Private blocks As List(Of B9273DAC.A6AB3C30)
+        Private activeIndices As New Stack(Of Integer)
+        Private blocks As New List(Of B9273DAC.A6AB3C30)
 
 #End Region
 

@@ -4,6 +4,9 @@ Partial Public Class B9273DAC
         Inherits db
 
         Private 数值 As Double
+        Public Sub New(ByVal 初值 As Double)
+            数值 = 初值
+        End Sub
         ''' <summary>
         ''' Negation reads the operand as Double, so an integer operand comes back in a Double
         ''' holder.
@@ -13,6 +16,9 @@ Partial Public Class B9273DAC
         End Function
         Public Overrides Function A70EDB00() As Type
             Return GetType(Double)
+        End Function
+        Public Overrides Function __n9477ce8e3dd3936619fd8bc8() As Object
+            Return 数值
         End Function
         Public Overrides Function B7250387() As UIntPtr
             If IntPtr.Size = 4 Then

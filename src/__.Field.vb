@@ -10,6 +10,10 @@ Partial Public Class B9273DAC
         ''' stored FieldInfo.
         ''' </summary>
         Private 所属对象 As o, 字段 As FieldInfo
+        Public Sub New(ByVal 字段 As FieldInfo, ByVal 所属对象 As o)
+            Me.字段 = 字段
+            Me.所属对象 = 所属对象
+        End Sub
         Public Overrides Sub __n308b72ccbca55c8f1dbd6e2b(ByVal 新值 As Object)
             所属对象.__n8f28a19e110379b158c85703(字段, 新值)
         End Sub

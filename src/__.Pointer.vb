@@ -6,6 +6,9 @@ Partial Public Class B9273DAC
         Inherits db
 
         Private 方法 As MethodBase
+        Public Sub New(ByVal 初值 As MethodBase)
+            方法 = 初值
+        End Sub
 
         ''' <summary>
         ''' A value that is not a MethodBase throws InvalidCastException. Null is stored as is.

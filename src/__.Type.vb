@@ -7,6 +7,10 @@ Partial Public Class B9273DAC
         Inherits o
 
         Private 类型 As Type, 对象 As Object
+        Public Sub New(ByVal 对象 As Object, ByVal 类型 As Type)
+            Me.对象 = 对象
+            Me.类型 = 类型
+        End Sub
 
         Public Overrides Sub __n308b72ccbca55c8f1dbd6e2b(ByVal 新值 As Object)
             对象 = 新值

@@ -11,6 +11,10 @@ Partial Public Class B9273DAC
         ''' address valid and large enough for the widest access, up to 8 bytes.
         ''' </summary>
         Private 类型 As Type, 地址 As IntPtr
+        Public Sub New(ByVal 地址 As IntPtr, ByVal 类型 As Type)
+            Me.地址 = 地址
+            Me.类型 = 类型
+        End Sub
 
         ''' <summary>
         ''' Always reports Pointer, whatever 类型 holds.
