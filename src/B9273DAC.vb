@@ -85,8 +85,8 @@ Partial Public Class B9273DAC
             Dim sum As ULong = If(rightValue > ULong.MaxValue - leftValue, rightValue - (ULong.MaxValue - leftValue) - 1UL, leftValue + rightValue)
             Dim result As New B9273DAC.du(ToInt64Bits(sum))
             Dim flags As Integer = 0
-            Dim signMask As ULong = &H80000000UL
-            ' Flag 2 is set when left and right both differ from the sum in the masked bit.
+            Dim signMask As ULong = &H8000000000000000UL
+            ' Flag 2 is set when left and right both differ from the sum in the sign bit, bit 63.
             If ((leftValue Xor sum) And (rightValue Xor sum) And signMask) <> 0UL Then
                 flags = flags Or 2
             End If

@@ -28,13 +28,15 @@ Public Class HolderTests
 
     <Fact>
     Public Sub AddFlagsSignedOverflowAndWrapsAround()
-        Dim sum = Op("du", "zp", Du(&H7FFFFFFFL), Du(1))
-        Assert.Equal(&H80000000L, sum.__n9949d491964f39461b68e6e2())
-        Assert.Equal(2, sum.__n66a68d82bff97a9f2a867614() And 2)
-        ' ULong.MaxValue + 2 wraps to 1 without an overflow exception and without flag 2.
+        Dim sum = Op("du", "zp", Du(Long.MaxValue), Du(1))
+        Assert.Equal(Long.MinValue, sum.__n9949d491964f39461b68e6e2())
+        Assert.Equal(2, sum.__n66a68d82bff97a9f2a867614())
+        ' A carry out of bit 31 alone is no overflow or carry of the 64-bit sum.
+        Assert.Equal(0, Op("du", "zp", Du(&HFFFFFFFFL), Du(1)).__n66a68d82bff97a9f2a867614())
+        ' ULong.MaxValue + 2 wraps to 1 without an overflow exception, with carry flag 64 only.
         Dim wrapped = Op("du", "zp", Du(-1), Du(2))
         Assert.Equal(1L, wrapped.__n9949d491964f39461b68e6e2())
-        Assert.Equal(0, wrapped.__n66a68d82bff97a9f2a867614() And 2)
+        Assert.Equal(64, wrapped.__n66a68d82bff97a9f2a867614())
     End Sub
 
     <Fact>
