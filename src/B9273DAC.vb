@@ -166,7 +166,7 @@ Partial Public Class B9273DAC
             If IntPtr.Size <> 4 Then
                 Return New IntPtr(Me.BA0EB701)
             End If
-            Return New IntPtr(CLng(ToInt32Bits(Me.BA0EB701)))
+            Return New IntPtr(ToInt32Bits(Me.BA0EB701))
         End Function
 
         Public Overrides Function B806D6AB() As Double

@@ -35,7 +35,7 @@ Partial Public Class B9273DAC
             Else
                 Select Case Type.GetTypeCode(新值.GetType())
                     Case TypeCode.Byte : Marshal.WriteByte(地址, Convert.ToByte(新值))
-                    Case TypeCode.SByte : Marshal.WriteByte(地址, CByte(CInt(Convert.ToSByte(新值)) And &HFF))
+                    Case TypeCode.SByte : Marshal.WriteByte(地址, CByte(Convert.ToSByte(新值) And &HFF))
                     Case TypeCode.Char : Marshal.WriteInt16(地址, Convert.ToChar(新值))
                     Case TypeCode.Int16 : Marshal.WriteInt16(地址, Convert.ToInt16(新值))
                     ' BitConverter moves the exact bits into the signed type that the Write call
@@ -62,7 +62,7 @@ Partial Public Class B9273DAC
             If IntPtr.Size <> 4 Then
                 Return New UIntPtr(BitConverter.ToUInt64(BitConverter.GetBytes(Marshal.ReadInt64(地址)), 0))
             Else
-                Return New UIntPtr(CUInt(CLng(Marshal.ReadInt32(地址)) And &HFFFFFFFFL))
+                Return New UIntPtr(CUInt(Marshal.ReadInt32(地址) And &HFFFFFFFFL))
             End If
         End Function
         ''' <summary>
@@ -97,9 +97,9 @@ Partial Public Class B9273DAC
                     Case TypeCode.SByte : Return CSByte(CInt(Marshal.ReadByte(地址)) << 24 >> 24)
                     Case TypeCode.Char : Return ChrW(Marshal.ReadInt16(地址))
                     Case TypeCode.Int16 : Return Marshal.ReadInt16(地址)
-                    Case TypeCode.UInt16 : Return CUShort(CInt(Marshal.ReadInt16(地址)) And &HFFFF)
+                    Case TypeCode.UInt16 : Return CUShort(Marshal.ReadInt16(地址) And &HFFFF)
                     Case TypeCode.Int32 : Return Marshal.ReadInt32(地址)
-                    Case TypeCode.UInt32 : Return CUInt(CLng(Marshal.ReadInt32(地址)) And &HFFFFFFFFL)
+                    Case TypeCode.UInt32 : Return CUInt(Marshal.ReadInt32(地址) And &HFFFFFFFFL)
                     Case TypeCode.Int64 : Return Marshal.ReadInt64(地址)
                     Case TypeCode.UInt64 : Return BitConverter.ToUInt64(BitConverter.GetBytes(Marshal.ReadInt64(地址)), 0)
                     Case TypeCode.Single : Return BitConverter.ToSingle(BitConverter.GetBytes(Marshal.ReadInt32(地址)), 0)
@@ -122,7 +122,7 @@ Partial Public Class B9273DAC
             Return Marshal.ReadInt32(地址)
         End Function
         Public Overrides Function B523A59A() As UShort
-            Return CUShort(CInt(Marshal.ReadInt16(地址)) And &HFFFF)
+            Return CUShort(Marshal.ReadInt16(地址) And &HFFFF)
         End Function
         Public Overrides Function __n5261a2c397b15bb835f43880() As o
             Return New bg(地址, 类型)
@@ -131,7 +131,7 @@ Partial Public Class B9273DAC
             Return Marshal.ReadByte(地址)
         End Function
         Public Overrides Function __nec45306961f94ad95b8a33d3() As UInteger
-            Return CUInt(CLng(Marshal.ReadInt32(地址)) And &HFFFFFFFFL)
+            Return CUInt(Marshal.ReadInt32(地址) And &HFFFFFFFFL)
         End Function
         Public Overrides Function __n9949d491964f39461b68e6e2() As Long
             Return Marshal.ReadInt64(地址)

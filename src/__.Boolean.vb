@@ -23,8 +23,7 @@ Partial Public Class B9273DAC
             Return GetType(Boolean)
         End Function
         Public Overrides Function B8B2FF22() As Integer
-            Dim 维 = 布尔值
-            If 维 = False Then Return 0
+            If Not 布尔值 Then Return 0
             Return 1
         End Function
         Public Overrides Function __n9477ce8e3dd3936619fd8bc8() As Object
@@ -34,8 +33,7 @@ Partial Public Class B9273DAC
             Return New A6B77024(布尔值)
         End Function
         Public Overrides Function __n5b17539591e94c5b313add49() As db
-            Dim 位 = B8B2FF22()
-            Return New bw(位)
+            Return New bw(B8B2FF22())
         End Function
 
 #End Region
