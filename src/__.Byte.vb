@@ -20,7 +20,7 @@ Partial Public Class B9273DAC
             Return 字节值
         End Function
         ''' <summary>
-        ''' Narrows the source's 64-bit value to a byte. If bit 32 of the source's flags is set the
+        ''' Narrows the source's 64-bit value to a byte. If flag 32 of the source's flags is set the
         ''' limit is 255, otherwise 127, and a larger value sets overflow flag 2. Only the low byte
         ''' is kept, so 300 gives 44.
         ''' </summary>
@@ -28,9 +28,9 @@ Partial Public Class B9273DAC
             Dim 数值 As ULong = 源.__na6e1d63570154f479446b76a()
             Dim 溢出标志 As Integer = 0
             If (源.__n66a68d82bff97a9f2a867614() And 32) <> 0 Then
-                If 数值 > 255UL Then 溢出标志 = 2
+                If 数值 > Byte.MaxValue Then 溢出标志 = 2
             Else
-                If 数值 > 127UL Then 溢出标志 = 2
+                If 数值 > SByte.MaxValue Then 溢出标志 = 2
             End If
             源 = New bw(CByte(数值 And 255UL))
             源.EEA4DEBC(溢出标志)

@@ -6,16 +6,16 @@ Partial Public Class B9273DAC
         Private qo As UShort
 
         ''' <summary>
-        ''' This follows the byte rule with limits 65535 (bit 32 set) or 32767. Only the low 16 bits
+        ''' This follows the byte rule with limits 65535 (flag 32 set) or 32767. Only the low 16 bits
         ''' are kept, so 70000 gives 4464.
         ''' </summary>
         Public Shared Function qp(ByVal 源 As o) As o
             Dim 数值 As ULong = 源.__na6e1d63570154f479446b76a()
             Dim 溢出标志 As Integer = 0
             If (源.__n66a68d82bff97a9f2a867614() And 32) <> 0 Then
-                If 数值 > 65535UL Then 溢出标志 = 2
+                If 数值 > UShort.MaxValue Then 溢出标志 = 2
             Else
-                If 数值 > 32767UL Then 溢出标志 = 2
+                If 数值 > Short.MaxValue Then 溢出标志 = 2
             End If
             源 = New bw(CUShort(数值 And &HFFFFUL))
             源.EEA4DEBC(溢出标志)
