@@ -30,7 +30,7 @@ Partial Public Class B9273DAC
             If (源.__n66a68d82bff97a9f2a867614() And 32) <> 0 Then
                 If 数值 > Byte.MaxValue Then 溢出标志 = 2
             Else
-                If 数值 > SByte.MaxValue Then 溢出标志 = 2
+                If 数值 > CULng(SByte.MaxValue) Then 溢出标志 = 2
             End If
             源 = New bw(CByte(数值 And 255UL))
             源.EEA4DEBC(溢出标志)

@@ -15,7 +15,7 @@ Partial Public Class B9273DAC
             If (源.__n66a68d82bff97a9f2a867614() And 32) <> 0 Then
                 If 数值 > UShort.MaxValue Then 溢出标志 = 2
             Else
-                If 数值 > Short.MaxValue Then 溢出标志 = 2
+                If 数值 > CULng(Short.MaxValue) Then 溢出标志 = 2
             End If
             源 = New bw(CUShort(数值 And &HFFFFUL))
             源.EEA4DEBC(溢出标志)
